@@ -1,0 +1,87 @@
+Public Class BinaryZerosForm
+    Dim _random As New Random
+    Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _targetNumber, _zeroCount, _thirdOffset, _resultValue, min, res, _maxValueA, _maxValueB As Integer
+    Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
+    Public _zeroPositions(8), _productAB, _productCD As Integer
+
+    ''' <summary>
+    ''' Turns an integer into superscript digits for an exponent, so 555 becomes "⁵⁵⁵". A negative
+    ''' value gets "⁻" first, and its minus sign is skipped.
+    ''' </summary>
+    Private Function getSuperiorFigure(ByVal vv As Integer) As String
+        Dim symbols() = {"⁰"c, "¹"c, "²"c, "³"c, "⁴"c, "⁵"c, "⁶"c, "⁷"c, "⁸"c, "⁹"c, "⁺"c, "⁻"c}
+        Dim supStr As New List(Of String)
+        Dim arrStr() As Char = vv.ToString.ToCharArray
+        Dim i1 As Integer = 0
+
+        If vv < 0 Then
+            supStr.Add(symbols(11).ToString)
+            i1 = i1 + 1
+        End If
+        For i As Integer = i1 To arrStr.Length - 1
+            supStr.Add(symbols(CInt(arrStr(i).ToString)).ToString)
+        Next
+        Return String.Join("", supStr.ToArray)
+    End Function
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        min = 111
+        _resultValue = 0
+        _zeroCount = 0
+        res = 0
+
+        Dim pfc As New System.Drawing.Text.PrivateFontCollection()
+        ' The bytes are pinned so the address handed to AddMemoryFont stays fixed.
+        pfc.AddMemoryFont(System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned).AddrOfPinnedObject, My.Resources.ar.Length)
+        Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)
+        ResultLabel.Font = font1
+        ' Random.Next excludes its upper bound, so this is always 2 and the first base shows as 4.
+        _firstExponent = _random.Next(2, 3)
+        _firstOffset = _random.Next(555, 999)
+        _firstTerm = Str(2 ^ _firstExponent) + getSuperiorFigure(_firstOffset)
+        _secondExponent = _random.Next(3, 5)
+        _secondOffset = _random.Next(1111, 2222)
+        _secondTerm = " + " + Str(2 ^ _secondExponent) + getSuperiorFigure(_secondOffset)
+        _thirdOffset = _random.Next(777, 888)
+        _thirdTerm = " - " + CStr(2) + getSuperiorFigure(_thirdOffset)
+        ' Below 128, so at most 7 binary digits, which fit indices 1 to 7 of _zeroPositions.
+        _targetNumber = _random.Next(77, 125)
+
+        ResultLabel.Text = _firstTerm + _secondTerm + _thirdTerm + " - " + CStr(_targetNumber)
+        _productAB = _firstExponent * _firstOffset
+        _productCD = _secondExponent * _secondOffset
+
+    End Sub
+
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If AnswerBox.Text <> "" Then
+            Dim nns As Integer
+            Dim vvs As Integer
+            Dim zeros As Integer
+            Dim resultf As Integer
+            Dim i As Integer
+            ' _productCD is at least 3333, above any _productAB, so the second term sets the bit
+            ' length.
+            nns = _productCD + 1
+            resultf = _productAB
+            _binaryText = Convert.ToString(_targetNumber, 2)
+            For i = 1 To Len(_binaryText)
+                If Mid(_binaryText, i, 1) = "1" Then
+                    _zeroPositions(i) = (Len(_binaryText) - i)
+                    _zeroCount = _zeroCount + 1
+                    If (Len(_binaryText) - i) < min Then min = (Len(_binaryText) - i)
+                End If
+            Next
+            ' For target 80 (1010000: two ones, lowest at 4) and _productAB 1200, this gives 1196.
+            vvs = (_productAB - min - (_zeroCount - 1)) + 1
+            zeros = nns - vvs
+            ' Non-numeric text makes CDbl throw. A wrong answer leaves _answerCorrect at 0.
+            If CDbl(AnswerBox.Text) = zeros Then
+                _answerCorrect = 1
+            End If
+            Me.Hide()
+            NumberBaseForm.Show()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,53 @@
+Public Class ResultForm
+
+    Private Sub ResultForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NameLabel.Text = f1.fam
+        ' Any value of k other than 1 counts as wrong. The solution buttons start hidden in the
+        ' designer and are shown only here.
+        If f1.k = 1 Then
+            ResultLabel1.Text = "Задача №1 - ПРАВИЛЬНО!!!"
+        Else
+            ResultLabel1.Text = "Задача №1 - НЕПРАВИЛЬНО!!!"
+            TaskButton1.Visible = True
+        End If
+        If f2.k = 1 Then
+            ResultLabel2.Text = "Задача №2 - ПРАВИЛЬНО!!!"
+        Else
+            ResultLabel2.Text = "Задача №2 - НЕПРАВИЛЬНО!!!"
+            TaskButton2.Visible = True
+        End If
+        If f3.k = 1 Then
+            ResultLabel3.Text = "Задача №3 - ПРАВИЛЬНО!!!"
+        Else
+            ResultLabel3.Text = "Задача №3 - НЕПРАВИЛЬНО!!!"
+            TaskButton3.Visible = True
+        End If
+        ' Answers are copied once when the form loads, so later edits in those text boxes do not
+        ' appear here.
+        AnswerLabel1.Text = "Ваш ответ: " & f1.t.Text
+        AnswerLabel2.Text = "Ваш ответ: " & f2.t.Text
+        AnswerLabel3.Text = "Ваш ответ: " & f3.t.Text
+    End Sub
+
+    Private Sub TaskButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaskButton1.Click
+        resh1.Show()
+    End Sub
+
+    Private Sub TaskButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaskButton2.Click
+        resh2.Show()
+    End Sub
+
+    Private Sub TaskButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaskButton3.Click
+        resh3.Show()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ege.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' The form has no control box, so this button is its only close; Exit ends the whole
+        ' application.
+        Application.Exit()
+    End Sub
+End Class

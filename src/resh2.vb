@@ -1,0 +1,101 @@
+Imports System.Drawing.Text
+Imports System.Runtime.InteropServices
+
+
+Public Class resh2
+    Dim dd(8) As Integer
+    Dim t, kk, min, f, g, h As Integer
+    Dim s As String
+
+    Private Function getSuperiorFigure(ByVal vv As Integer) As String
+        Dim HighFigureArray(11) As Char
+        HighFigureArray(0) = "⁰"
+        HighFigureArray(1) = "¹"
+        HighFigureArray(2) = "²"
+        HighFigureArray(3) = "³"
+        HighFigureArray(4) = "⁴"
+        HighFigureArray(5) = "⁵"
+        HighFigureArray(6) = "⁶"
+        HighFigureArray(7) = "⁷"
+        HighFigureArray(8) = "⁸"
+        HighFigureArray(9) = "⁹"
+        HighFigureArray(10) = "⁺"
+        HighFigureArray(11) = "⁻"
+
+        Dim charlist As New List(Of String)
+        Dim oriFigure = vv.ToString.ToCharArray
+        Dim i As Integer = 0
+
+        ' ToString puts the minus sign at index 0, so the loop starts past it.
+        If vv < 0 Then
+            charlist.Add(HighFigureArray(11).ToString)
+            i += 1
+        End If
+
+        For n = i To oriFigure.Length - 1
+            ' Each char here is a digit, so its text converts to the array index: "7" picks "⁷".
+            charlist.Add(HighFigureArray(oriFigure(n).ToString).ToString)
+        Next
+
+        Return String.Join("", charlist.ToArray)
+    End Function
+
+
+    Private Sub resh2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Dim pFonts As PrivateFontCollection = New PrivateFontCollection
+
+        ' Pinned so the address given to AddMemoryFont stays fixed while the font is in use.
+        pFonts.AddMemoryFont(GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned).AddrOfPinnedObject(), My.Resources.ar.Length)
+
+        Dim memFont As Font
+
+        memFont = New Font(pFonts.Families(0), 28, FontStyle.Bold)
+        PowersLabel.Font = memFont
+        NumberLabel.Font = memFont
+
+        NumberLabel.Text = f2.ll.Text
+        PowersLabel.Text = ""
+        s = f2.s
+        StepOneLabel.Text &= f2.x & " = " & s
+        ' The digit count is the highest power plus one, e.g. f2.o = 7 gives 8.
+        Dim q As Integer = f2.o + 1
+        Dim u As Integer = f2.p
+        ' If s holds no "1", min keeps this value.
+        min = 999
+        For k = 1 To Len(s)
+            If Mid(s, k, 1) = "1" Then
+                ' Store the power of each 1, counted from the right: s = "1010" gives dd(1) = 3,
+                ' dd(3) = 1, kk = 2, min = 1.
+                dd(k) = Len(s) - k
+                kk += 1
+                If Len(s) - k < min Then
+                    min = Len(s) - k
+                End If
+            End If
+        Next
+        For k = 1 To Len(f1.s)
+            For z = 1 To (Len(f1.s) - 1)
+                If dd(k) > dd(k + 1) Then
+                    t = dd(k)
+                    dd(k) = dd(k + 1)
+                    dd(k + 1) = t
+                End If
+            Next
+        Next
+        PowersLabel.Text &= 2 & getSuperiorFigure(f2.o) & "+" & 2 & getSuperiorFigure(f2.p) & "-" & 2 & getSuperiorFigure(f2.l)
+        For k = 1 To Len(f1.s)
+            If Mid(s, k, 1) = "1" Then
+                PowersLabel.Text &= "-" & 2 & getSuperiorFigure(Len(s) - k)
+            End If
+        Next
+        DigitCountLabel.Text = "Количество разрядов = " & q
+        ' With f2.p = 5, min = 1, kk = 2 this gives 5 - 1 - 2 + 1 = 3. The koled text repeats
+        ' these terms, so change both together.
+        Dim qq As Integer = f2.p - min - kk + 1
+        Dim qw As Integer = q - qq
+
+        koled.Text = "Количество единиц = " & f2.p & " - " & min & " - " & kk & " + " & 1 & " = " & qq
+        f = f2.l - min
+        AnswerLabel.Text = "Ответ: " & q & " - " & qq & " = " & qw
+    End Sub
+End Class
