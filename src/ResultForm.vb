@@ -10,13 +10,13 @@ Public Class ResultForm
             ResultLabel1.Text = "Задача №1 - НЕПРАВИЛЬНО!!!"
             TaskButton1.Visible = True
         End If
-        If f2.k = 1 Then
+        If BinaryZerosForm._answerCorrect = 1 Then
             ResultLabel2.Text = "Задача №2 - ПРАВИЛЬНО!!!"
         Else
             ResultLabel2.Text = "Задача №2 - НЕПРАВИЛЬНО!!!"
             TaskButton2.Visible = True
         End If
-        If f3.k = 1 Then
+        If NumberBaseForm._answerCorrect = 1 Then
             ResultLabel3.Text = "Задача №3 - ПРАВИЛЬНО!!!"
         Else
             ResultLabel3.Text = "Задача №3 - НЕПРАВИЛЬНО!!!"
@@ -25,8 +25,8 @@ Public Class ResultForm
         ' Answers are copied once when the form loads, so later edits in those text boxes do not
         ' appear here.
         AnswerLabel1.Text = "Ваш ответ: " & f1.t.Text
-        AnswerLabel2.Text = "Ваш ответ: " & f2.t.Text
-        AnswerLabel3.Text = "Ваш ответ: " & f3.t.Text
+        AnswerLabel2.Text = "Ваш ответ: " & BinaryZerosForm.AnswerBox.Text
+        AnswerLabel3.Text = "Ваш ответ: " & NumberBaseForm.AnswerBox.Text
     End Sub
 
     Private Sub TaskButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaskButton1.Click

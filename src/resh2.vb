@@ -53,13 +53,13 @@ Public Class resh2
         PowersLabel.Font = memFont
         NumberLabel.Font = memFont
 
-        NumberLabel.Text = f2.ll.Text
+        NumberLabel.Text = BinaryZerosForm.ResultLabel.Text
         PowersLabel.Text = ""
-        s = f2.s
-        StepOneLabel.Text &= f2.x & " = " & s
-        ' The digit count is the highest power plus one, e.g. f2.o = 7 gives 8.
-        Dim q As Integer = f2.o + 1
-        Dim u As Integer = f2.p
+        s = BinaryZerosForm._binaryText
+        StepOneLabel.Text &= BinaryZerosForm._targetNumber & " = " & s
+        ' The digit count is the highest power plus one, e.g. BinaryZerosForm._productCD = 7 gives 8.
+        Dim q As Integer = BinaryZerosForm._productCD + 1
+        Dim u As Integer = BinaryZerosForm._productAB
         ' If s holds no "1", min keeps this value.
         min = 999
         For k = 1 To Len(s)
@@ -82,20 +82,20 @@ Public Class resh2
                 End If
             Next
         Next
-        PowersLabel.Text &= 2 & getSuperiorFigure(f2.o) & "+" & 2 & getSuperiorFigure(f2.p) & "-" & 2 & getSuperiorFigure(f2.l)
+        PowersLabel.Text &= 2 & getSuperiorFigure(BinaryZerosForm._productCD) & "+" & 2 & getSuperiorFigure(BinaryZerosForm._productAB) & "-" & 2 & getSuperiorFigure(BinaryZerosForm._thirdOffset)
         For k = 1 To Len(f1.s)
             If Mid(s, k, 1) = "1" Then
                 PowersLabel.Text &= "-" & 2 & getSuperiorFigure(Len(s) - k)
             End If
         Next
         DigitCountLabel.Text = "Количество разрядов = " & q
-        ' With f2.p = 5, min = 1, kk = 2 this gives 5 - 1 - 2 + 1 = 3. The koled text repeats
+        ' With BinaryZerosForm._productAB = 5, min = 1, kk = 2 this gives 5 - 1 - 2 + 1 = 3. The koled text repeats
         ' these terms, so change both together.
-        Dim qq As Integer = f2.p - min - kk + 1
+        Dim qq As Integer = BinaryZerosForm._productAB - min - kk + 1
         Dim qw As Integer = q - qq
 
-        koled.Text = "Количество единиц = " & f2.p & " - " & min & " - " & kk & " + " & 1 & " = " & qq
-        f = f2.l - min
+        koled.Text = "Количество единиц = " & BinaryZerosForm._productAB & " - " & min & " - " & kk & " + " & 1 & " = " & qq
+        f = BinaryZerosForm._thirdOffset - min
         AnswerLabel.Text = "Ответ: " & q & " - " & qq & " = " & qw
     End Sub
 End Class

@@ -36,7 +36,7 @@ Public Class resh3
         QuestionLabel.Font = fnt
         ExponentLabel.Font = fnt
 
-        QuestionLabel.Text = f3.ll.Text
+        QuestionLabel.Text = NumberBaseForm.ResultLabel.Text
         TermsLabel.Text = ""
 
         ' The loop records the power of every "1" in s, counted from the right, so "101" stores
@@ -63,9 +63,9 @@ Public Class resh3
                 End If
             Next
         Next
-        ExponentLabel.Text = f3.osn & getSuperiorFigure(f3.p) & " - " & f3.osn & getSuperiorFigure(f3.x)
+        ExponentLabel.Text = NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productAB) & " - " & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffsetValue)
         With TermsLabel
-            .Text = .Text & f3.osn & getSuperiorFigure(f3.o) & "+" & f3.osn & getSuperiorFigure(f3.p) & " - " & f3.osn & getSuperiorFigure(f3.x) & "+" & f3.osn & getSuperiorFigure(f3.l)
+            .Text = .Text & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productCD) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productAB) & " - " & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffsetValue) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffset)
         End With
         For i As Integer = 1 To Len(f1.s)
             If (Mid(s, i, 1) = "1") Then
@@ -75,14 +75,14 @@ Public Class resh3
             End If
         Next
         ' The count is p minus x, so p=10 and x=3 gives 7.
-        f = f3.p - f3.x
+        f = NumberBaseForm._productAB - NumberBaseForm._thirdOffsetValue
 
         With StepTwoLabel
-            .Text = .Text & f3.x & " нулей и " & f3.p & " - " & f3.x & " цифр " & f3.cifr
+            .Text = .Text & NumberBaseForm._thirdOffsetValue & " нулей и " & NumberBaseForm._productAB & " - " & NumberBaseForm._thirdOffsetValue & " цифр " & NumberBaseForm.cifr
         End With
 
         With AnswerLabel
-            .Text = .Text & "Количество цифр " & f3.cifr & " = " & f
+            .Text = .Text & "Количество цифр " & NumberBaseForm.cifr & " = " & f
         End With
 
     End Sub
