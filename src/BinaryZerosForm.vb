@@ -73,8 +73,8 @@ Public Class BinaryZerosForm
                     If (Len(_binaryText) - i) < min Then min = (Len(_binaryText) - i)
                 End If
             Next
-            ' For target 80 (1010000: two ones, lowest at 4) and _productAB 1200, this gives 1196.
-            vvs = (_productAB - min - (_zeroCount - 1)) + 1
+            ' For target 80 (1010000: two ones, lowest at 4) and _productAB 1200, this gives 1195.
+            vvs = _productAB - min - _zeroCount + 1
             zeros = nns - vvs
             ' Non-numeric text makes CDbl throw. A wrong answer leaves _answerCorrect at 0.
             If CDbl(AnswerBox.Text) = zeros Then
