@@ -3,6 +3,7 @@ Public Class BinaryZerosForm
     Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _targetNumber, _zeroCount, _thirdOffset, _resultValue, min, res, _maxValueA, _maxValueB As Integer
     Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
     Public _zeroPositions(8), _productAB, _productCD As Integer
+    Dim pfc As New System.Drawing.Text.PrivateFontCollection()
 
     ''' <summary>
     ''' Turns an integer into superscript digits for an exponent, so 555 becomes "⁵⁵⁵". A negative
@@ -30,7 +31,6 @@ Public Class BinaryZerosForm
         _zeroCount = 0
         res = 0
 
-        Dim pfc As New System.Drawing.Text.PrivateFontCollection()
         ' The bytes are pinned so the address handed to AddMemoryFont stays fixed.
         pfc.AddMemoryFont(System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned).AddrOfPinnedObject, My.Resources.ar.Length)
         Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)

@@ -4,6 +4,7 @@ Public Class NumberBaseForm
     Public _productAB, _productCD, _baseNumber, cifr As Integer
     Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
     Public _zeroPositions(8) As Integer
+    Dim pfc As New System.Drawing.Text.PrivateFontCollection()
 
     ''' <summary>
     ''' Same superscript mapping as in BinaryZerosForm. Each decimal digit becomes its superscript
@@ -29,7 +30,6 @@ Public Class NumberBaseForm
         _adjustedValue = 0
         _zeroCount = 0
 
-        Dim pfc As New System.Drawing.Text.PrivateFontCollection()
         ' The bytes are pinned so the address handed to AddMemoryFont stays fixed.
         pfc.AddMemoryFont(System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned).AddrOfPinnedObject, My.Resources.ar.Length)
         Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)

@@ -2,6 +2,7 @@ Public Class f1
     Dim _random As New Random
     Public k, x, o, p, l As Integer
     Public s, fam As String
+    Dim pfc As New System.Drawing.Text.PrivateFontCollection()
 
     ''' <summary>
     ''' Same superscript mapping as in BinaryZerosForm. Each decimal digit becomes its superscript
@@ -23,7 +24,6 @@ Public Class f1
     End Function
 
     Private Sub f1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pfc As New System.Drawing.Text.PrivateFontCollection()
         ' The bytes are pinned so the address handed to AddMemoryFont stays fixed.
         pfc.AddMemoryFont(System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned).AddrOfPinnedObject, My.Resources.ar.Length)
         Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)

@@ -4,6 +4,7 @@ Imports System.Drawing.Text
 Public Class resh1
 
     Dim dd(8) As Integer, t, kk, min, f, g, h As Integer, s As String
+    Dim pfc As New PrivateFontCollection()
 
     Private Function getSuperiorFigure(ByVal vv As Integer) As String
         '''задаём текстовые представления верхнего регистра для значений 0-9
@@ -27,7 +28,6 @@ Public Class resh1
     End Function
 
     Private Sub resh1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pfc As New PrivateFontCollection()
         ' Pinned so the address handed to AddMemoryFont does not move.
         pfc.AddMemoryFont( _
                             GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned).AddrOfPinnedObject(), _

@@ -6,6 +6,7 @@ Public Class resh2
     Dim dd(8) As Integer
     Dim t, kk, min, f, g, h As Integer
     Dim s As String
+    Dim pFonts As PrivateFontCollection = New PrivateFontCollection
 
     Private Function getSuperiorFigure(ByVal vv As Integer) As String
         Dim HighFigureArray(11) As Char
@@ -42,7 +43,6 @@ Public Class resh2
 
 
     Private Sub resh2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Dim pFonts As PrivateFontCollection = New PrivateFontCollection
 
         ' Pinned so the address given to AddMemoryFont stays fixed while the font is in use.
         pFonts.AddMemoryFont(GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned).AddrOfPinnedObject(), My.Resources.ar.Length)

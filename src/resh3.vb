@@ -4,6 +4,7 @@ Imports System.Runtime.InteropServices
 
 Public Class resh3
     Dim dd(8) As Integer, t As Integer, kk As Integer, min As Integer, f As Integer, g As Integer, h As Integer, s As String
+    Dim pfc As PrivateFontCollection = New PrivateFontCollection
     Private Function getSuperiorFigure(ByVal vv As Integer) As String
         ' Each decimal digit maps to its superscript character, and a leading minus becomes the
         ' superscript minus, so -12 gives "⁻¹²".
@@ -22,7 +23,6 @@ Public Class resh3
         Return String.Join("", superior.ToArray())
     End Function
     Private Sub resh3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim pfc As PrivateFontCollection = New PrivateFontCollection
         ' Вставка шрифта из ресурсов:
 
         pfc.AddMemoryFont( _
