@@ -128,4 +128,30 @@ Public Class FormTests
         Assert.Equal(zeros2, AnswerOf(Forms.resh2.AnswerLabel.Text))
         Assert.True(Forms.ege.Visible)
     End Sub
+
+    <Fact>
+    Public Sub FontForms_AfterGarbageCollection_StillPaint()
+        ' Mono hands an exception thrown in painting to Application.ThreadException and goes on.
+        Dim paintError As Exception = Nothing
+        Dim onPaintError As Threading.ThreadExceptionEventHandler = Sub(sender, e) paintError = e.Exception
+        AddHandler System.Windows.Forms.Application.ThreadException, onPaintError
+        Walk(1, 1, 1)
+        Forms.ResultForm.TaskButton1.PerformClick()
+        Forms.ResultForm.TaskButton2.PerformClick()
+        Forms.ResultForm.TaskButton3.PerformClick()
+        Dim fontForms As Form() = {Forms.f1, Forms.BinaryZerosForm, Forms.NumberBaseForm, Forms.resh1, Forms.resh2, Forms.resh3}
+        For Each shown As Form In fontForms
+            shown.Show()
+        Next
+        Application.DoEvents()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        GC.Collect()
+        For Each shown As Form In fontForms
+            shown.Refresh()
+        Next
+        Application.DoEvents()
+        RemoveHandler System.Windows.Forms.Application.ThreadException, onPaintError
+        Assert.Null(paintError)
+    End Sub
 End Class
