@@ -76,8 +76,8 @@ Public Class BinaryZerosForm
             ' For target 80 (1010000: two ones, lowest at 4) and _productAB 1200, this gives 1195.
             vvs = _productAB - min - _zeroCount + 1
             zeros = nns - vvs
-            ' Non-numeric text makes CDbl throw. A wrong answer leaves _answerCorrect at 0.
-            If CDbl(AnswerBox.Text) = zeros Then
+            ' Non-numeric text counts as wrong. A wrong answer leaves _answerCorrect at 0.
+            If IsNumeric(AnswerBox.Text) AndAlso CDbl(AnswerBox.Text) = zeros Then
                 _answerCorrect = 1
             End If
             Me.Hide()

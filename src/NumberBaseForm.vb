@@ -58,7 +58,7 @@ Public Class NumberBaseForm
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' An empty box is ignored, and non-numeric text makes CDbl throw.
+        ' An empty box is ignored, and non-numeric text counts as wrong.
         If AnswerBox.Text <> "" Then
             Dim i As Integer
             For i = 1 To Len(_binaryText)
@@ -73,7 +73,7 @@ Public Class NumberBaseForm
             ' answer is 70.
             _adjustedValue = (_productAB - _thirdOffsetValue)
 
-            If CDbl(AnswerBox.Text) = _adjustedValue Then
+            If IsNumeric(AnswerBox.Text) AndAlso CDbl(AnswerBox.Text) = _adjustedValue Then
                 _answerCorrect = 1
             End If
             ' _answerCorrect stays 0 unless the answer matched. The form is hidden, not closed, so

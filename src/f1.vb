@@ -52,8 +52,8 @@ Public Class f1
                     If (Len(s) - i) < min Then min = (Len(s) - i)
                 End If
             Next
-            ' The count resh1 explains. Non-numeric text makes CDbl throw, as in the other task forms.
-            If CDbl(t.Text) = (l - min) - (kk - 1) + 2 Then
+            ' The count resh1 explains. Non-numeric text counts as wrong, as in the other task forms.
+            If IsNumeric(t.Text) AndAlso CDbl(t.Text) = (l - min) - (kk - 1) + 2 Then
                 k = 1
             End If
             Me.Hide()

@@ -130,6 +130,25 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub Results_NonNumericAnswers_CountAsWrong()
+        Forms.ege.Show()
+        Forms.ege.SurnameBox.Text = "Иванов"
+        Forms.ege.Button1.PerformClick()
+        Forms.f1.t.Text = "abc"
+        Forms.f1.Button1.PerformClick()
+        Forms.BinaryZerosForm.AnswerBox.Text = " "
+        Forms.BinaryZerosForm.Button1.PerformClick()
+        Forms.NumberBaseForm.AnswerBox.Text = "7 a"
+        Forms.NumberBaseForm.Button1.PerformClick()
+        With Forms.ResultForm
+            Assert.True(.Visible)
+            Assert.Equal("Задача №1 - НЕПРАВИЛЬНО!!!", .ResultLabel1.Text)
+            Assert.Equal("Задача №2 - НЕПРАВИЛЬНО!!!", .ResultLabel2.Text)
+            Assert.Equal("Задача №3 - НЕПРАВИЛЬНО!!!", .ResultLabel3.Text)
+        End With
+    End Sub
+
+    <Fact>
     Public Sub FontForms_AfterGarbageCollection_StillPaint()
         ' Mono hands an exception thrown in painting to Application.ThreadException and goes on.
         Dim paintError As Exception = Nothing
