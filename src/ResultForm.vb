@@ -42,6 +42,10 @@ Public Class ResultForm
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The next round loads new task, result and solution forms, so this round's are closed.
+        For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+            If Application.OpenForms(i) IsNot ege Then Application.OpenForms(i).Close()
+        Next
         ege.Show()
     End Sub
 

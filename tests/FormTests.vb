@@ -121,12 +121,17 @@ Public Class FormTests
             Assert.Equal("Задача №3 - ПРАВИЛЬНО!!!", .ResultLabel3.Text)
             .TaskButton1.PerformClick()
             .TaskButton2.PerformClick()
-            .Button1.PerformClick()
         End With
         Assert.Equal(ones1, AnswerOf(Forms.resh1.AnswerLabel.Text))
         Assert.Equal(Forms.BinaryZerosForm.ResultLabel.Text, Forms.resh2.NumberLabel.Text)
         Assert.Equal(zeros2, AnswerOf(Forms.resh2.AnswerLabel.Text))
+        Forms.ResultForm.Button1.PerformClick()
         Assert.True(Forms.ege.Visible)
+        ' A second round with right answers is graded anew.
+        Walk(0, 0, 0)
+        Assert.Equal("Задача №1 - ПРАВИЛЬНО!!!", Forms.ResultForm.ResultLabel1.Text)
+        Assert.Equal("Задача №2 - ПРАВИЛЬНО!!!", Forms.ResultForm.ResultLabel2.Text)
+        Assert.False(Forms.ResultForm.TaskButton1.Visible)
     End Sub
 
     <Fact>
