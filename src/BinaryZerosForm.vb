@@ -4,6 +4,7 @@ Public Class BinaryZerosForm
     Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
     Public _zeroPositions(8), _productAB, _productCD As Integer
     Dim pfc As New System.Drawing.Text.PrivateFontCollection()
+    Dim fontHandle As System.Runtime.InteropServices.GCHandle
 
     ''' <summary>
     ''' Turns an integer into superscript digits for an exponent, so 555 becomes "⁵⁵⁵". A negative
@@ -31,8 +32,9 @@ Public Class BinaryZerosForm
         _zeroCount = 0
         res = 0
 
-        ' The bytes are pinned so the address handed to AddMemoryFont stays fixed.
-        pfc.AddMemoryFont(System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned).AddrOfPinnedObject, My.Resources.ar.Length)
+        ' The bytes are pinned so the address handed to AddMemoryFont stays fixed, until the form closes.
+        fontHandle = System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned)
+        pfc.AddMemoryFont(fontHandle.AddrOfPinnedObject, My.Resources.ar.Length)
         Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)
         ResultLabel.Font = font1
         ' Random.Next excludes its upper bound, so this is always 2 and the first base shows as 4.
@@ -83,5 +85,10 @@ Public Class BinaryZerosForm
             Me.Hide()
             NumberBaseForm.Show()
         End If
+    End Sub
+
+    Private Sub Form2_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        pfc.Dispose()
+        fontHandle.Free()
     End Sub
 End Class

@@ -5,6 +5,7 @@ Public Class NumberBaseForm
     Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
     Public _zeroPositions(8) As Integer
     Dim pfc As New System.Drawing.Text.PrivateFontCollection()
+    Dim fontHandle As System.Runtime.InteropServices.GCHandle
 
     ''' <summary>
     ''' Same superscript mapping as in BinaryZerosForm. Each decimal digit becomes its superscript
@@ -30,8 +31,9 @@ Public Class NumberBaseForm
         _adjustedValue = 0
         _zeroCount = 0
 
-        ' The bytes are pinned so the address handed to AddMemoryFont stays fixed.
-        pfc.AddMemoryFont(System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned).AddrOfPinnedObject, My.Resources.ar.Length)
+        ' The bytes are pinned so the address handed to AddMemoryFont stays fixed, until the form closes.
+        fontHandle = System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned)
+        pfc.AddMemoryFont(fontHandle.AddrOfPinnedObject, My.Resources.ar.Length)
         Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)
         ResultLabel.Font = font1
         ' The base is 3 to 6, and cifr is its largest digit, e.g. 2 in base 3.
@@ -81,5 +83,10 @@ Public Class NumberBaseForm
             Me.Hide()
             ResultForm.Show()
         End If
+    End Sub
+
+    Private Sub NumberBaseForm_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        pfc.Dispose()
+        fontHandle.Free()
     End Sub
 End Class

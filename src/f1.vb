@@ -3,6 +3,7 @@ Public Class f1
     Public k, x, o, p, l As Integer
     Public s, fam As String
     Dim pfc As New System.Drawing.Text.PrivateFontCollection()
+    Dim fontHandle As System.Runtime.InteropServices.GCHandle
 
     ''' <summary>
     ''' Same superscript mapping as in BinaryZerosForm. Each decimal digit becomes its superscript
@@ -24,8 +25,9 @@ Public Class f1
     End Function
 
     Private Sub f1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The bytes are pinned so the address handed to AddMemoryFont stays fixed.
-        pfc.AddMemoryFont(System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned).AddrOfPinnedObject, My.Resources.ar.Length)
+        ' The bytes are pinned so the address handed to AddMemoryFont stays fixed, until the form closes.
+        fontHandle = System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned)
+        pfc.AddMemoryFont(fontHandle.AddrOfPinnedObject, My.Resources.ar.Length)
         Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)
         ll.Font = font1
         ' The ranges of BinaryZerosForm: 4 to a power, 8 or 16 to a power, so o > p > l, and x has
@@ -59,5 +61,10 @@ Public Class f1
             Me.Hide()
             BinaryZerosForm.Show()
         End If
+    End Sub
+
+    Private Sub f1_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        pfc.Dispose()
+        fontHandle.Free()
     End Sub
 End Class

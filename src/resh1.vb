@@ -5,6 +5,7 @@ Public Class resh1
 
     Dim dd(8) As Integer, t, kk, min, f, g, h As Integer, s As String
     Dim pfc As New PrivateFontCollection()
+    Dim fontHandle As GCHandle
 
     Private Function getSuperiorFigure(ByVal vv As Integer) As String
         '''задаём текстовые представления верхнего регистра для значений 0-9
@@ -28,9 +29,10 @@ Public Class resh1
     End Function
 
     Private Sub resh1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Pinned so the address handed to AddMemoryFont does not move.
+        ' Pinned so the address handed to AddMemoryFont does not move, until the form closes.
+        fontHandle = GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned)
         pfc.AddMemoryFont( _
-                            GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned).AddrOfPinnedObject(), _
+                            fontHandle.AddrOfPinnedObject(), _
                             My.Resources.ar.Length _
                             )
         Dim superior_font As New Font( _
@@ -77,5 +79,10 @@ Public Class resh1
         ' and g=8.
         g = f - (kk - 1) + 2
         AnswerLabel.Text = AnswerLabel.Text & f & " - " & kk - 1 & " + 2 = " & g
+    End Sub
+
+    Private Sub resh1_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        pfc.Dispose()
+        fontHandle.Free()
     End Sub
 End Class

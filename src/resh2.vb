@@ -7,6 +7,7 @@ Public Class resh2
     Dim t, kk, min, f, g, h As Integer
     Dim s As String
     Dim pFonts As PrivateFontCollection = New PrivateFontCollection
+    Dim fontHandle As GCHandle
 
     Private Function getSuperiorFigure(ByVal vv As Integer) As String
         Dim HighFigureArray(11) As Char
@@ -44,8 +45,10 @@ Public Class resh2
 
     Private Sub resh2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
-        ' Pinned so the address given to AddMemoryFont stays fixed while the font is in use.
-        pFonts.AddMemoryFont(GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned).AddrOfPinnedObject(), My.Resources.ar.Length)
+        ' Pinned so the address given to AddMemoryFont stays fixed while the font is in use, until
+        ' the form closes.
+        fontHandle = GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned)
+        pFonts.AddMemoryFont(fontHandle.AddrOfPinnedObject(), My.Resources.ar.Length)
 
         Dim memFont As Font
 
@@ -97,5 +100,10 @@ Public Class resh2
         koled.Text = "Количество единиц = " & BinaryZerosForm._productAB & " - " & min & " - " & kk & " + " & 1 & " = " & qq
         f = BinaryZerosForm._thirdOffset - min
         AnswerLabel.Text = "Ответ: " & q & " - " & qq & " = " & qw
+    End Sub
+
+    Private Sub resh2_FormClosed(sender As System.Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        pFonts.Dispose()
+        fontHandle.Free()
     End Sub
 End Class

@@ -5,6 +5,7 @@ Imports System.Runtime.InteropServices
 Public Class resh3
     Dim dd(8) As Integer, t As Integer, kk As Integer, min As Integer, f As Integer, g As Integer, h As Integer, s As String
     Dim pfc As PrivateFontCollection = New PrivateFontCollection
+    Dim fontHandle As GCHandle
     Private Function getSuperiorFigure(ByVal vv As Integer) As String
         ' Each decimal digit maps to its superscript character, and a leading minus becomes the
         ' superscript minus, so -12 gives "⁻¹²".
@@ -25,8 +26,9 @@ Public Class resh3
     Private Sub resh3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Вставка шрифта из ресурсов:
 
+        fontHandle = GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned)
         pfc.AddMemoryFont( _
-                GCHandle.Alloc(My.Resources.ar, GCHandleType.Pinned) _
+                fontHandle _
                 .AddrOfPinnedObject(), My.Resources.ar.Length)
 
         ' Получим новый объект шрифта:
@@ -85,5 +87,10 @@ Public Class resh3
             .Text = .Text & "Количество цифр " & NumberBaseForm.cifr & " = " & f
         End With
 
+    End Sub
+
+    Private Sub resh3_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        pfc.Dispose()
+        fontHandle.Free()
     End Sub
 End Class
