@@ -78,10 +78,10 @@ Public Class resh2
         Next
         For k = 1 To Len(f1.s)
             For z = 1 To (Len(f1.s) - 1)
-                If dd(k) > dd(k + 1) Then
-                    t = dd(k)
-                    dd(k) = dd(k + 1)
-                    dd(k + 1) = t
+                If dd(z) > dd(z + 1) Then
+                    t = dd(z)
+                    dd(z) = dd(z + 1)
+                    dd(z + 1) = t
                 End If
             Next
         Next

@@ -58,10 +58,10 @@ Public Class resh3
         ' This sorts dd in ascending order, so unset zero slots move to the front.
         For i As Integer = 1 To Len(f1.s)
             For j As Integer = 1 To Len(f1.s) - 1
-                If (dd(i) > dd(i + 1)) Then
-                    t = dd(i)
-                    dd(i) = dd(i + 1)
-                    dd(i + 1) = t
+                If (dd(j) > dd(j + 1)) Then
+                    t = dd(j)
+                    dd(j) = dd(j + 1)
+                    dd(j + 1) = t
                 End If
             Next
         Next
