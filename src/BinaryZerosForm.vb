@@ -26,7 +26,7 @@ Public Class BinaryZerosForm
         Return String.Join("", supStr.ToArray)
     End Function
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BinaryZerosForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         min = 111
         _resultValue = 0
         _zeroCount = 0
@@ -87,7 +87,7 @@ Public Class BinaryZerosForm
         End If
     End Sub
 
-    Private Sub Form2_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub BinaryZerosForm_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
         pfc.Dispose()
         fontHandle.Free()
     End Sub
