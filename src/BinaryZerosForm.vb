@@ -61,12 +61,10 @@ Public Class BinaryZerosForm
             Dim nns As Integer
             Dim vvs As Integer
             Dim zeros As Integer
-            Dim resultf As Integer
             Dim i As Integer
             ' _productCD is at least 3333, above any _productAB, so the second term sets the bit
             ' length.
             nns = _productCD + 1
-            resultf = _productAB
             _binaryText = Convert.ToString(_targetNumber, 2)
             For i = 1 To Len(_binaryText)
                 If Mid(_binaryText, i, 1) = "1" Then
