@@ -1,8 +1,8 @@
 Public Class BinaryZerosForm
     Dim _random As New Random
-    Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _targetNumber, _zeroCount, _thirdOffset, _resultValue, min, res, _maxValueA, _maxValueB As Integer
+    Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _targetNumber, _oneCount, _thirdOffset, _resultValue, min, res, _maxValueA, _maxValueB As Integer
     Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
-    Public _zeroPositions(8), _productAB, _productCD As Integer
+    Public _onePowers(8), _productAB, _productCD As Integer
     Dim pfc As New System.Drawing.Text.PrivateFontCollection()
     Dim fontHandle As System.Runtime.InteropServices.GCHandle
 
@@ -29,7 +29,7 @@ Public Class BinaryZerosForm
     Private Sub BinaryZerosForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         min = 111
         _resultValue = 0
-        _zeroCount = 0
+        _oneCount = 0
         res = 0
 
         ' The bytes are pinned so the address handed to AddMemoryFont stays fixed, until the form closes.
@@ -46,7 +46,7 @@ Public Class BinaryZerosForm
         _secondTerm = " + " + Str(2 ^ _secondExponent) + getSuperiorFigure(_secondOffset)
         _thirdOffset = _random.Next(777, 888)
         _thirdTerm = " - " + CStr(2) + getSuperiorFigure(_thirdOffset)
-        ' Below 128, so at most 7 binary digits, which fit indices 1 to 7 of _zeroPositions.
+        ' Below 128, so at most 7 binary digits, which fit indices 1 to 7 of _onePowers.
         _targetNumber = _random.Next(77, 125)
 
         ResultLabel.Text = _firstTerm + _secondTerm + _thirdTerm + " - " + CStr(_targetNumber)
@@ -68,13 +68,13 @@ Public Class BinaryZerosForm
             _binaryText = Convert.ToString(_targetNumber, 2)
             For i = 1 To Len(_binaryText)
                 If Mid(_binaryText, i, 1) = "1" Then
-                    _zeroPositions(i) = (Len(_binaryText) - i)
-                    _zeroCount = _zeroCount + 1
+                    _onePowers(i) = (Len(_binaryText) - i)
+                    _oneCount = _oneCount + 1
                     If (Len(_binaryText) - i) < min Then min = (Len(_binaryText) - i)
                 End If
             Next
             ' For target 80 (1010000: two ones, lowest at 4) and _productAB 1200, this gives 1195.
-            vvs = _productAB - min - _zeroCount + 1
+            vvs = _productAB - min - _oneCount + 1
             zeros = nns - vvs
             ' Non-numeric text counts as wrong. A wrong answer leaves _answerCorrect at 0.
             If IsNumeric(AnswerBox.Text) AndAlso CDbl(AnswerBox.Text) = zeros Then

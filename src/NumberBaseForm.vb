@@ -1,9 +1,9 @@
 Public Class NumberBaseForm
     Dim _random As New Random
-    Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _thirdOffsetValue, _zeroCount, _thirdOffset, _adjustedValue, min As Integer
+    Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _thirdOffsetValue, _oneCount, _thirdOffset, _adjustedValue, min As Integer
     Public _productAB, _productCD, _baseNumber, cifr As Integer
     Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
-    Public _zeroPositions(8) As Integer
+    Public _onePowers(8) As Integer
     Dim pfc As New System.Drawing.Text.PrivateFontCollection()
     Dim fontHandle As System.Runtime.InteropServices.GCHandle
 
@@ -29,7 +29,7 @@ Public Class NumberBaseForm
     Private Sub NumberBaseForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         min = 111
         _adjustedValue = 0
-        _zeroCount = 0
+        _oneCount = 0
 
         ' The bytes are pinned so the address handed to AddMemoryFont stays fixed, until the form closes.
         fontHandle = System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned)
@@ -65,8 +65,8 @@ Public Class NumberBaseForm
             Dim i As Integer
             For i = 1 To Len(_binaryText)
                 If Mid(_binaryText, i, 1) = "1" Then
-                    _zeroPositions(i) = (Len(_binaryText) - i)
-                    _zeroCount = _zeroCount + 1
+                    _onePowers(i) = (Len(_binaryText) - i)
+                    _oneCount = _oneCount + 1
                     If (Len(_binaryText) - i) < min Then min = (Len(_binaryText) - i)
                 End If
             Next
