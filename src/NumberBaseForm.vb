@@ -1,6 +1,6 @@
 Public Class NumberBaseForm
     Dim _random As New Random
-    Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _thirdOffsetValue, _oneCount, _thirdOffset, _adjustedValue, min As Integer
+    Public _answerCorrect, _firstExponent, _firstOffset, _secondExponent, _secondOffset, _spareG, _spareH, _fourthOffset, _oneCount, _thirdOffset, _adjustedValue, min As Integer
     Public _productAB, _productCD, _baseNumber, cifr As Integer
     Public _binaryText, _firstTerm, _secondTerm, _thirdTerm As String
     Public _onePowers(8) As Integer
@@ -50,8 +50,8 @@ Public Class NumberBaseForm
         _secondTerm = " + " + CStr(_baseNumber ^ _secondExponent) + getSuperiorFigure(_secondOffset)
         _thirdOffset = _random.Next(9, 15)
         _thirdTerm = " + " + CStr(_baseNumber) + getSuperiorFigure(_thirdOffset)
-        _thirdOffsetValue = _random.Next(17, 29)
-        Dim s4 As String = " - " + CStr(_baseNumber) + getSuperiorFigure(_thirdOffsetValue)
+        _fourthOffset = _random.Next(17, 29)
+        Dim s4 As String = " - " + CStr(_baseNumber) + getSuperiorFigure(_fourthOffset)
         ResultLabel.Text = _firstTerm + _secondTerm + _thirdTerm + s4
         _productAB = _firstExponent * _firstOffset
         _productCD = _secondExponent * _secondOffset
@@ -71,9 +71,9 @@ Public Class NumberBaseForm
                 End If
             Next
 
-            ' With _firstOffset 45, _productAB is 90. With _thirdOffsetValue 20, the expected
+            ' With _firstOffset 45, _productAB is 90. With _fourthOffset 20, the expected
             ' answer is 70.
-            _adjustedValue = (_productAB - _thirdOffsetValue)
+            _adjustedValue = (_productAB - _fourthOffset)
 
             If IsNumeric(AnswerBox.Text) AndAlso CDbl(AnswerBox.Text) = _adjustedValue Then
                 _answerCorrect = 1

@@ -65,9 +65,9 @@ Public Class resh3
                 End If
             Next
         Next
-        ExponentLabel.Text = NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productAB) & " - " & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffsetValue)
+        ExponentLabel.Text = NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productAB) & " - " & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._fourthOffset)
         With TermsLabel
-            .Text = .Text & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productCD) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productAB) & " - " & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffsetValue) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffset)
+            .Text = .Text & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productCD) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productAB) & " - " & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._fourthOffset) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffset)
         End With
         For i As Integer = 1 To Len(f1.s)
             If (Mid(s, i, 1) = "1") Then
@@ -76,11 +76,11 @@ Public Class resh3
                 End With
             End If
         Next
-        ' The count is p minus x, so p=10 and x=3 gives 7.
-        f = NumberBaseForm._productAB - NumberBaseForm._thirdOffsetValue
+        ' The count is _productAB minus _fourthOffset, so 10 and 3 give 7.
+        f = NumberBaseForm._productAB - NumberBaseForm._fourthOffset
 
         With StepTwoLabel
-            .Text = .Text & NumberBaseForm._thirdOffsetValue & " нулей и " & NumberBaseForm._productAB & " - " & NumberBaseForm._thirdOffsetValue & " цифр " & NumberBaseForm.cifr
+            .Text = .Text & NumberBaseForm._fourthOffset & " нулей и " & NumberBaseForm._productAB & " - " & NumberBaseForm._fourthOffset & " цифр " & NumberBaseForm.cifr
         End With
 
         With AnswerLabel
