@@ -4,7 +4,7 @@ Public Class ResultForm
         NameLabel.Text = f1.fam
         ' Any value of k other than 1 counts as wrong. The solution buttons start hidden in the
         ' designer and are shown only here.
-        If f1.k = 1 Then
+        If f1._answerCorrect = 1 Then
             ResultLabel1.Text = "Задача №1 - ПРАВИЛЬНО!!!"
         Else
             ResultLabel1.Text = "Задача №1 - НЕПРАВИЛЬНО!!!"
@@ -24,7 +24,7 @@ Public Class ResultForm
         End If
         ' Answers are copied once when the form loads, so later edits in those text boxes do not
         ' appear here.
-        AnswerLabel1.Text = "Ваш ответ: " & f1.t.Text
+        AnswerLabel1.Text = "Ваш ответ: " & f1.AnswerBox.Text
         AnswerLabel2.Text = "Ваш ответ: " & BinaryZerosForm.AnswerBox.Text
         AnswerLabel3.Text = "Ваш ответ: " & NumberBaseForm.AnswerBox.Text
     End Sub

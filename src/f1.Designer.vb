@@ -22,21 +22,21 @@ Partial Class f1
     'Не изменяйте ее в редакторе исходного кода.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.t = New System.Windows.Forms.TextBox
+        Me.AnswerBox = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
-        Me.ll = New System.Windows.Forms.Label
+        Me.ResultLabel = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
-        't
+        'AnswerBox
         '
-        Me.t.Font = New System.Drawing.Font("Bookman Old Style", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.t.Location = New System.Drawing.Point(225, 121)
-        Me.t.Name = "t"
-        Me.t.Size = New System.Drawing.Size(131, 42)
-        Me.t.TabIndex = 0
-        Me.t.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.AnswerBox.Font = New System.Drawing.Font("Bookman Old Style", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.AnswerBox.Location = New System.Drawing.Point(225, 121)
+        Me.AnswerBox.Name = "AnswerBox"
+        Me.AnswerBox.Size = New System.Drawing.Size(131, 42)
+        Me.AnswerBox.TabIndex = 0
+        Me.AnswerBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label1
         '
@@ -70,16 +70,16 @@ Partial Class f1
         Me.Button1.Text = "В В О Д"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'll
+        'ResultLabel
         '
-        Me.ll.AutoSize = True
-        Me.ll.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ll.Font = New System.Drawing.Font("Times New Roman", 36.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.ll.Location = New System.Drawing.Point(30, 48)
-        Me.ll.Name = "ll"
-        Me.ll.Size = New System.Drawing.Size(165, 55)
-        Me.ll.TabIndex = 4
-        Me.ll.Text = "Label1"
+        Me.ResultLabel.AutoSize = True
+        Me.ResultLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ResultLabel.Font = New System.Drawing.Font("Times New Roman", 36.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.ResultLabel.Location = New System.Drawing.Point(30, 48)
+        Me.ResultLabel.Name = "ResultLabel"
+        Me.ResultLabel.Size = New System.Drawing.Size(165, 55)
+        Me.ResultLabel.TabIndex = 4
+        Me.ResultLabel.Text = "Label1"
         '
         'f1
         '
@@ -88,11 +88,11 @@ Partial Class f1
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.MediumSeaGreen
         Me.ClientSize = New System.Drawing.Size(612, 185)
-        Me.Controls.Add(Me.t)
+        Me.Controls.Add(Me.AnswerBox)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.ll)
+        Me.Controls.Add(Me.ResultLabel)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "f1"
@@ -102,9 +102,9 @@ Partial Class f1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents t As System.Windows.Forms.TextBox
+    Friend WithEvents AnswerBox As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents ll As System.Windows.Forms.Label
+    Friend WithEvents ResultLabel As System.Windows.Forms.Label
 End Class

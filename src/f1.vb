@@ -1,7 +1,7 @@
 Public Class f1
     Dim _random As New Random
-    Public k, x, o, p, l As Integer
-    Public s, fam As String
+    Public _answerCorrect, _targetNumber, _productCD, _productAB, _thirdOffset As Integer
+    Public _binaryText, fam As String
     Dim pfc As New System.Drawing.Text.PrivateFontCollection()
     Dim fontHandle As System.Runtime.InteropServices.GCHandle
 
@@ -29,34 +29,34 @@ Public Class f1
         fontHandle = System.Runtime.InteropServices.GCHandle.Alloc(My.Resources.ar, System.Runtime.InteropServices.GCHandleType.Pinned)
         pfc.AddMemoryFont(fontHandle.AddrOfPinnedObject, My.Resources.ar.Length)
         Dim font1 As New System.Drawing.Font(pfc.Families(0), 28, FontStyle.Bold)
-        ll.Font = font1
-        ' The ranges of BinaryZerosForm: 4 to a power, 8 or 16 to a power, so o > p > l, and x has
-        ' 7 binary digits, fewer than l.
+        ResultLabel.Font = font1
+        ' The ranges of BinaryZerosForm: 4 to a power, 8 or 16 to a power, so _productCD > _productAB >
+        ' _thirdOffset, and _targetNumber has 7 binary digits, fewer than _thirdOffset.
         Dim a As Integer = _random.Next(2, 3)
         Dim b As Integer = _random.Next(555, 999)
         Dim c As Integer = _random.Next(3, 5)
         Dim d As Integer = _random.Next(1111, 2222)
-        l = _random.Next(777, 888)
-        x = _random.Next(77, 125)
-        ll.Text = CStr(2 ^ a) + getSuperiorFigure(b) + " + " + CStr(2 ^ c) + getSuperiorFigure(d) + " + " + CStr(2) + getSuperiorFigure(l) + " - " + CStr(x)
-        p = a * b
-        o = c * d
+        _thirdOffset = _random.Next(777, 888)
+        _targetNumber = _random.Next(77, 125)
+        ResultLabel.Text = CStr(2 ^ a) + getSuperiorFigure(b) + " + " + CStr(2 ^ c) + getSuperiorFigure(d) + " + " + CStr(2) + getSuperiorFigure(_thirdOffset) + " - " + CStr(_targetNumber)
+        _productAB = a * b
+        _productCD = c * d
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If t.Text <> "" Then
+        If AnswerBox.Text <> "" Then
             Dim kk As Integer = 0
             Dim min As Integer = 999
-            s = Convert.ToString(x, 2)
-            For i As Integer = 1 To Len(s)
-                If Mid(s, i, 1) = "1" Then
+            _binaryText = Convert.ToString(_targetNumber, 2)
+            For i As Integer = 1 To Len(_binaryText)
+                If Mid(_binaryText, i, 1) = "1" Then
                     kk = kk + 1
-                    If (Len(s) - i) < min Then min = (Len(s) - i)
+                    If (Len(_binaryText) - i) < min Then min = (Len(_binaryText) - i)
                 End If
             Next
             ' The count resh1 explains. Non-numeric text counts as wrong, as in the other task forms.
-            If IsNumeric(t.Text) AndAlso CDbl(t.Text) = (l - min) - (kk - 1) + 2 Then
-                k = 1
+            If IsNumeric(AnswerBox.Text) AndAlso CDbl(AnswerBox.Text) = (_thirdOffset - min) - (kk - 1) + 2 Then
+                _answerCorrect = 1
             End If
             Me.Hide()
             BinaryZerosForm.Show()

@@ -41,10 +41,10 @@ Public Class resh1
         Me.ExpansionLabel.Font = superior_font
         Me.TitleLabel.Font = superior_font
 
-        TitleLabel.Text = f1.ll.Text
+        TitleLabel.Text = f1.ResultLabel.Text
         ExpansionLabel.Text = ""
-        s = f1.s
-        StepDescriptionLabel.Text &= f1.x & " = " & s
+        s = f1._binaryText
+        StepDescriptionLabel.Text &= f1._targetNumber & " = " & s
         ' Stays 999 if s contains no "1".
         min = 999
         For o = 1 To Len(s)
@@ -57,8 +57,8 @@ Public Class resh1
             End If
         Next
 
-        For i = 1 To Len(f1.s)
-            For j = 1 To Len(f1.s) - 1
+        For i = 1 To Len(f1._binaryText)
+            For j = 1 To Len(f1._binaryText) - 1
                 If dd(j) > dd(j + 1) Then
                     t = dd(j)
                     dd(j) = dd(j + 1)
@@ -67,16 +67,16 @@ Public Class resh1
             Next
         Next
 
-        Me.ExpansionLabel.Text = ExpansionLabel.Text & 2 & getSuperiorFigure(f1.o) & "+" & 2 & getSuperiorFigure(f1.p) & "+" & 2 & getSuperiorFigure(f1.l)
-        For j = 1 To Len(f1.s)
+        Me.ExpansionLabel.Text = ExpansionLabel.Text & 2 & getSuperiorFigure(f1._productCD) & "+" & 2 & getSuperiorFigure(f1._productAB) & "+" & 2 & getSuperiorFigure(f1._thirdOffset)
+        For j = 1 To Len(f1._binaryText)
             If Mid(s, j, 1) = "1" Then
                 ExpansionLabel.Text = ExpansionLabel.Text & "-" & 2 & getSuperiorFigure(Len(s) - j)
             End If
         Next
-        f = f1.l - min
-        DifferenceLabel.Text = f1.l & " - " & min & " = " & f
-        ' kk - 1 leaves out the smallest power already used in f; e.g. l=10, min=2, kk=3 gives f=8
-        ' and g=8.
+        f = f1._thirdOffset - min
+        DifferenceLabel.Text = f1._thirdOffset & " - " & min & " = " & f
+        ' kk - 1 leaves out the smallest power already used in f; e.g. _thirdOffset=10, min=2, kk=3
+        ' gives f=8 and g=8.
         g = f - (kk - 1) + 2
         AnswerLabel.Text = AnswerLabel.Text & f & " - " & kk - 1 & " + 2 = " & g
     End Sub

@@ -76,8 +76,8 @@ Public Class resh2
                 End If
             End If
         Next
-        For k = 1 To Len(f1.s)
-            For z = 1 To (Len(f1.s) - 1)
+        For k = 1 To Len(f1._binaryText)
+            For z = 1 To (Len(f1._binaryText) - 1)
                 If dd(z) > dd(z + 1) Then
                     t = dd(z)
                     dd(z) = dd(z + 1)
@@ -86,7 +86,7 @@ Public Class resh2
             Next
         Next
         PowersLabel.Text &= 2 & getSuperiorFigure(BinaryZerosForm._productCD) & "+" & 2 & getSuperiorFigure(BinaryZerosForm._productAB) & "-" & 2 & getSuperiorFigure(BinaryZerosForm._thirdOffset)
-        For k = 1 To Len(f1.s)
+        For k = 1 To Len(f1._binaryText)
             If Mid(s, k, 1) = "1" Then
                 PowersLabel.Text &= "-" & 2 & getSuperiorFigure(Len(s) - k)
             End If

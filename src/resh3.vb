@@ -56,8 +56,8 @@ Public Class resh3
 
 
         ' This sorts dd in ascending order, so unset zero slots move to the front.
-        For i As Integer = 1 To Len(f1.s)
-            For j As Integer = 1 To Len(f1.s) - 1
+        For i As Integer = 1 To Len(f1._binaryText)
+            For j As Integer = 1 To Len(f1._binaryText) - 1
                 If (dd(j) > dd(j + 1)) Then
                     t = dd(j)
                     dd(j) = dd(j + 1)
@@ -69,7 +69,7 @@ Public Class resh3
         With TermsLabel
             .Text = .Text & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productCD) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._productAB) & " - " & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._fourthOffset) & "+" & NumberBaseForm._baseNumber & getSuperiorFigure(NumberBaseForm._thirdOffset)
         End With
-        For i As Integer = 1 To Len(f1.s)
+        For i As Integer = 1 To Len(f1._binaryText)
             If (Mid(s, i, 1) = "1") Then
                 With TermsLabel
                     .Text = .Text & "-" & 2 & getSuperiorFigure(Len(s) - i)

@@ -49,7 +49,7 @@ Public Class FormTests
         Forms.ege.Show()
         Forms.ege.SurnameBox.Text = "Иванов"
         Forms.ege.Button1.PerformClick()
-        Forms.f1.t.Text = CStr(CountDigits(Forms.f1.ll.Text, 2, 1) + offset1)
+        Forms.f1.AnswerBox.Text = CStr(CountDigits(Forms.f1.ResultLabel.Text, 2, 1) + offset1)
         Forms.f1.Button1.PerformClick()
         With Forms.BinaryZerosForm
             .AnswerBox.Text = CStr(CountDigits(.ResultLabel.Text, 2, 0) + offset2)
@@ -112,7 +112,7 @@ Public Class FormTests
     <Fact>
     Public Sub Results_WrongTasks1And2_SolutionsShowTrueCounts()
         Walk(1, -1, 0)
-        Dim ones1 As Integer = CountDigits(Forms.f1.ll.Text, 2, 1)
+        Dim ones1 As Integer = CountDigits(Forms.f1.ResultLabel.Text, 2, 1)
         Dim zeros2 As Integer = CountDigits(Forms.BinaryZerosForm.ResultLabel.Text, 2, 0)
         With Forms.ResultForm
             Assert.Equal("Задача №1 - НЕПРАВИЛЬНО!!!", .ResultLabel1.Text)
@@ -139,7 +139,7 @@ Public Class FormTests
         Forms.ege.Show()
         Forms.ege.SurnameBox.Text = "Иванов"
         Forms.ege.Button1.PerformClick()
-        Forms.f1.t.Text = "abc"
+        Forms.f1.AnswerBox.Text = "abc"
         Forms.f1.Button1.PerformClick()
         Forms.BinaryZerosForm.AnswerBox.Text = " "
         Forms.BinaryZerosForm.Button1.PerformClick()
