@@ -62,7 +62,6 @@ Public Class resh2
         StepOneLabel.Text &= BinaryZerosForm._targetNumber & " = " & s
         ' The digit count is the highest power plus one, e.g. BinaryZerosForm._productCD = 7 gives 8.
         Dim q As Integer = BinaryZerosForm._productCD + 1
-        Dim u As Integer = BinaryZerosForm._productAB
         ' If s holds no "1", min keeps this value.
         min = 999
         For k = 1 To Len(s)
