@@ -2,8 +2,8 @@ Public Class ResultForm
 
     Private Sub ResultForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         NameLabel.Text = f1.fam
-        ' Any value of k other than 1 counts as wrong. The solution buttons start hidden in the
-        ' designer and are shown only here.
+        ' Any value of _answerCorrect other than 1 counts as wrong. The solution buttons start hidden
+        ' in the designer and are shown only here.
         If f1._answerCorrect = 1 Then
             ResultLabel1.Text = "Задача №1 - ПРАВИЛЬНО!!!"
         Else
